@@ -5,7 +5,6 @@
 ' states into PostScript boolean words held in fields, then joins them with the text-box values
 ' into FeatureText, which the Save handler writes after calling it. ResetForm clears the
 ' checkboxes, which raises the same handlers and hides any shown preview marks.
-Imports System.Configuration.Install.InstallContext
 
 
 Public Class Form1
